@@ -21,14 +21,14 @@ Partial Class form1
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents lblSentence As System.Windows.Forms.Label
-    Friend WithEvents lable3 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lblFirst As System.Windows.Forms.Label
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.txtIn = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.lable3 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
@@ -72,13 +72,13 @@ Partial Class form1
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "Number of letters"
         '
-        'lable3
+        'Label3
         '
-        Me.lable3.Location = New System.Drawing.Point(24, 144)
-        Me.lable3.Name = "lable3"
-        Me.lable3.Size = New System.Drawing.Size(88, 23)
-        Me.lable3.TabIndex = 4
-        Me.lable3.Text = "first letter"
+        Me.Label3.Location = New System.Drawing.Point(24, 144)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(88, 23)
+        Me.Label3.TabIndex = 4
+        Me.Label3.Text = "first letter"
         '
         'Label4
         '
@@ -156,7 +156,7 @@ Partial Class form1
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(9, 22)
         Me.ClientSize = New System.Drawing.Size(552, 365)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblUC, Me.lblNumber, Me.lblMiddle, Me.lblLast, Me.lblFirst, Me.lblSentence, Me.Label6, Me.Label5, Me.Label4, Me.lable3, Me.Label2, Me.Button1, Me.Label1, Me.txtIn})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblUC, Me.lblNumber, Me.lblMiddle, Me.lblLast, Me.lblFirst, Me.lblSentence, Me.Label6, Me.Label5, Me.Label4, Me.Label3, Me.Label2, Me.Button1, Me.Label1, Me.txtIn})
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Name = "form1"
         Me.Text = "String functions"
